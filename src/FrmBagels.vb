@@ -116,4 +116,9 @@ Public Class FrmBagels
         'This will Update the number of Bagels on the list
         LblBagelNumbOutp.Text = CStr(LstBagels.Items.Count)
     End Sub
+
+    Private Sub BtnDisplayCount_Click(sender As Object, e As EventArgs) Handles BtnDisplayCount.Click
+        'Shows the number of bagels located on the Listbox
+        LblBagelNumbOutp.Text = CStr(LstBagels.Items.Count)
+    End Sub
 End Class

@@ -95,6 +95,15 @@ Public Class FrmBagelsTests
     End Sub
 
     <Fact>
+    Public Sub DisplayBagelCountShowsTheListsCount()
+        Dim Form = ShownForm()
+        Form.LblBagelNumbOutp.Text = ""
+        Form.BtnDisplayCount.PerformClick()
+        Assert.Equal("4", Form.LblBagelNumbOutp.Text)
+        Form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheWindow()
         Dim Form = ShownForm()
         Form.BtnExit.PerformClick()
