@@ -6,7 +6,7 @@ Public Class FrmBagelsTests
     End Function
 
     'Clicks the button, answers the message box it opens with the reply and returns the box's caption
-    Private Function Answer(Form As FrmBagels, Button As Button, Reply As String) As String
+    Private Function Answer(Button As Button, Reply As String) As String
         Dim Caption As String = Nothing
         Dim Watch As New Timer With {.Interval = 100}
         AddHandler Watch.Tick,
@@ -18,7 +18,6 @@ Public Class FrmBagelsTests
                         For Each Choice As Control In Box.Controls
                             If Choice.Text.Replace("&", "") = Reply Then CType(Choice, Button).PerformClick()
                         Next
-                        If Reply = "" Then Box.Close()
                         Exit For
                     End If
                 Next
@@ -62,9 +61,9 @@ Public Class FrmBagelsTests
     Public Sub AddBagelRefusesEmptyAndDuplicateInAnyCasing()
         Dim Form = ShownForm()
         Form.CboBagels.Text = ""
-        Assert.Equal("Input Error", Answer(Form, Form.BtnAdd, "OK"))
+        Assert.Equal("Input Error", Answer(Form.BtnAdd, "OK"))
         Form.CboBagels.Text = "bLUEBERRY"
-        Assert.Equal("Duplicates not allowed", Answer(Form, Form.BtnAdd, "OK"))
+        Assert.Equal("Duplicates not allowed", Answer(Form.BtnAdd, "OK"))
         Assert.Equal(4, Form.LstBagels.Items.Count)
         Assert.Equal("4", Form.LblBagelNumbOutp.Text)
         Form.Close()
@@ -73,7 +72,7 @@ Public Class FrmBagelsTests
     <Fact>
     Public Sub RemoveBagelTakesTheSelectedOneAndRefusesNoSelection()
         Dim Form = ShownForm()
-        Assert.Equal("Input Error", Answer(Form, Form.BtnRemove, "OK"))
+        Assert.Equal("Input Error", Answer(Form.BtnRemove, "OK"))
         Assert.Equal(4, Form.LstBagels.Items.Count)
         Form.LstBagels.SelectedItem = "Chocolate Chip"
         Form.BtnRemove.PerformClick()
@@ -85,9 +84,9 @@ Public Class FrmBagelsTests
     <Fact>
     Public Sub ClearBagelListEmptiesOnlyOnYesAndKeepsTheWindow()
         Dim Form = ShownForm()
-        Assert.Equal("Clear Confirmation", Answer(Form, Form.BtnClearList, "No"))
+        Assert.Equal("Clear Confirmation", Answer(Form.BtnClearList, "No"))
         Assert.Equal(4, Form.LstBagels.Items.Count)
-        Assert.Equal("Clear Confirmation", Answer(Form, Form.BtnClearList, "Yes"))
+        Assert.Equal("Clear Confirmation", Answer(Form.BtnClearList, "Yes"))
         Assert.Equal(0, Form.LstBagels.Items.Count)
         Assert.Equal("0", Form.LblBagelNumbOutp.Text)
         Assert.True(Form.Visible)
