@@ -103,12 +103,12 @@ Public Class FrmBagels
     ''' </summary>
     Private Sub BtnClearList_Click(sender As Object, e As EventArgs) Handles BtnClearList.Click
         'Declaration of a variable of type DialogResult
-        Dim DLRLCW As DialogResult
+        Dim ClearListResult As DialogResult
 
         'This will come from the user if they want to remove all the bagels from the list
-        DLRLCW = MessageBox.Show("Are you sure you want to clear ALL of the bagels in the list box?", "Clear Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+        ClearListResult = MessageBox.Show("Are you sure you want to clear ALL of the bagels in the list box?", "Clear Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         'If they click YES then the ListBox is cleared
-        If DLRLCW = DialogResult.Yes Then
+        If ClearListResult = DialogResult.Yes Then
             ' Button2 is the default, so Enter answers No and clearing needs an explicit Yes. On
             ' No the label below is still refreshed and shows the same count.
             LstBagels.Items.Clear()
